@@ -22,8 +22,8 @@ Public Class Form1
         Dim roll As Integer
 
         ' Rnd is below 1, so this gives 1 to 6: 0.99 * 6 = 5.94, Int gives 5, plus 1 is 6.
-        die1 = CInt(CSng(Int(Rnd() * 6) + 1))
-        die2 = CInt(CSng(Int(Rnd() * 6) + 1))
+        die1 = Int(Rnd() * 6) + 1
+        die2 = Int(Rnd() * 6) + 1
 
         roll = die1 + die2
 
